@@ -17,8 +17,9 @@ Public Class Form1
         Dim lpCurrentTotal As Integer
         Dim increase As Integer
 
-        ' The text is converted implicitly, so an empty or non-numeric box throws before any total
-        ' changes. A negative amount lowers the total.
+        ' An empty or non-numeric amount, which the implicit conversion cannot read, changes no
+        ' total. A negative amount lowers the total.
+        If Not IsNumeric(txtLPIncrease.Text) Then Exit Sub
         lpCurrentTotal = txtP1TotalLP.Text  'getting current LP
         increase = txtLPIncrease.Text   'getting amount to increase player LP
 
@@ -34,6 +35,7 @@ Public Class Form1
         Dim lpCurrentTotal As Integer
         Dim increase As Integer
 
+        If Not IsNumeric(txtLPIncrease.Text) Then Exit Sub
         lpCurrentTotal = txtP2TotalLP.Text  'getting current LP
         increase = txtLPIncrease.Text   'getting amount to increase player LP
 
@@ -49,6 +51,7 @@ Public Class Form1
         Dim lpCurrentTotal As Integer
         Dim decrease As Integer
 
+        If Not IsNumeric(txtLPDecrease.Text) Then Exit Sub
         lpCurrentTotal = txtP1TotalLP.Text  'getting current LP
         decrease = txtLPDecrease.Text   'getting amount to decrease player LP
 
@@ -64,6 +67,7 @@ Public Class Form1
         Dim lpCurrentTotal As Integer
         Dim decrease As Integer
 
+        If Not IsNumeric(txtLPDecrease.Text) Then Exit Sub
         lpCurrentTotal = txtP2TotalLP.Text  'getting current LP
         decrease = txtLPDecrease.Text   'getting amount to decrease player LP
 
@@ -85,6 +89,7 @@ Public Class Form1
         Dim monsOne As Integer
         Dim monsTwo As Integer
 
+        If Not IsNumeric(txtMonOne.Text) OrElse Not IsNumeric(txtMonTwo.Text) Then Exit Sub
         lpCurrentTotal = txtP1TotalLP.Text
         lpCurrentTotal2 = txtP2TotalLP.Text
         monsOne = txtMonOne.Text
@@ -130,6 +135,7 @@ Public Class Form1
         Dim monsOne As Integer
         Dim monsTwo As Integer
 
+        If Not IsNumeric(txtMonOne.Text) OrElse Not IsNumeric(txtMonTwo.Text) Then Exit Sub
         lpCurrentTotal = txtP1TotalLP.Text
         lpCurrentTotal2 = txtP2TotalLP.Text
         monsOne = txtMonOne.Text
@@ -159,21 +165,22 @@ Public Class Form1
         Dim monsOne As Double
         Dim monsTwo As Double
 
-        ' CInt throws on empty or non-numeric text, so this fails if an earlier duel cleared the
-        ' loser's monster box.
+        ' CInt would throw on empty or non-numeric text, as in the loser's box that an earlier duel
+        ' cleared, so then nothing changes.
+        If Not IsNumeric(txtMonOne.Text) OrElse Not IsNumeric(txtMonTwo.Text) Then Exit Sub
         lpCurrentTotal = CInt(txtP1TotalLP.Text)
         lpCurrentTotal2 = CInt(txtP2TotalLP.Text)
         monsOne = CInt(txtMonOne.Text)
         monsTwo = CInt(txtMonTwo.Text)
 
         If monsOne > monsTwo Then
-            ' An odd difference leaves a fraction: 1501 against 1000 takes 250.5, so 8000 is shown
-            ' as 7749.5.
-            lpCurrentTotal2 = lpCurrentTotal2 - ((monsOne - monsTwo) / 2)
+            ' The \ operator drops the fraction of an odd difference: 1501 against 1000 takes 250, so
+            ' 8000 becomes 7750.
+            lpCurrentTotal2 = lpCurrentTotal2 - ((monsOne - monsTwo) \ 2)
             txtP2TotalLP.Text = lpCurrentTotal2
             txtMonTwo.ResetText()
         Else
-            lpCurrentTotal = lpCurrentTotal - ((monsTwo - monsOne) / 2)
+            lpCurrentTotal = lpCurrentTotal - ((monsTwo - monsOne) \ 2)
             txtP1TotalLP.Text = lpCurrentTotal
             txtMonOne.ResetText()
 
@@ -186,11 +193,10 @@ Public Class Form1
 
         Dim lpCurrentTotal1 As Integer
 
-        ' A fractional total read into an Integer rounds to even, so 3999.5 becomes 4000.
         lpCurrentTotal1 = txtP1TotalLP.Text
 
-        ' The / operator yields a Double, so an odd total such as 7999 shows as 3999.5.
-        txtP1TotalLP.Text = lpCurrentTotal1 / 2
+        ' The \ operator divides whole numbers, so an odd total such as 7999 shows as 3999.
+        txtP1TotalLP.Text = lpCurrentTotal1 \ 2
     End Sub
 
     Private Sub btnP2Halve_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnP2Halve.Click
@@ -200,7 +206,7 @@ Public Class Form1
 
         lpCurrentTotal2 = txtP2TotalLP.Text
 
-        txtP2TotalLP.Text = lpCurrentTotal2 / 2
+        txtP2TotalLP.Text = lpCurrentTotal2 \ 2
     End Sub
 
 End Class

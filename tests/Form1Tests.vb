@@ -39,6 +39,8 @@ Public Class Form1Tests
         Press("btnP1Increase")
         Enter("txtLPIncrease", "-300")
         Press("btnP2Increase")
+        Enter("txtLPIncrease", "") ' an empty amount changes nothing
+        Press("btnP1Increase")
         Assert.Equal("8500", Shown("txtP1TotalLP"))
         Assert.Equal("7700", Shown("txtP2TotalLP"))
     End Sub
@@ -61,6 +63,9 @@ Public Class Form1Tests
         Assert.Equal("7300", Shown("txtP2TotalLP"))
         Assert.Equal("2500", Shown("txtMonOne"))
         Assert.Equal("", Shown("txtMonTwo"))
+        form.AcceptButton.PerformClick() ' Enter again with the loser's box empty changes nothing
+        Assert.Equal("8000", Shown("txtP1TotalLP"))
+        Assert.Equal("7300", Shown("txtP2TotalLP"))
 
         Enter("txtMonTwo", "2500") ' an equal attack: P1 pays
         Press("btnCalculate")
@@ -93,7 +98,7 @@ Public Class Form1Tests
         Enter("txtMonOne", "1501")
         Enter("txtMonTwo", "1000")
         Press("btnHalve")
-        Assert.Equal("7749.5", Shown("txtP2TotalLP"))
+        Assert.Equal("7750", Shown("txtP2TotalLP"))
         Assert.Equal("", Shown("txtMonTwo"))
 
         Enter("txtMonTwo", "2501")
@@ -108,7 +113,7 @@ Public Class Form1Tests
         Press("btnP1Decrease")
         Press("btnP1Halve")
         Press("btnP2Halve")
-        Assert.Equal("3999.5", Shown("txtP1TotalLP"))
+        Assert.Equal("3999", Shown("txtP1TotalLP"))
         Assert.Equal("4000", Shown("txtP2TotalLP"))
     End Sub
 
@@ -128,14 +133,13 @@ Public Class Form1Tests
     End Sub
 
     <Fact>
-    Public Sub AnEmptyOrNonNumericBoxThrowsBeforeAnyTotalChanges()
-        Enter("txtLPIncrease", "abc")
-        Assert.Throws(Of InvalidCastException)(Sub() Press("btnP2Increase"))
-        Enter("txtLPDecrease", "")
-        Assert.Throws(Of InvalidCastException)(Sub() Press("btnP1Decrease"))
+    Public Sub AnEmptyOrNonNumericBoxChangesNoTotal()
+        Enter("txtLPDecrease", "abc")
+        Press("btnP1Decrease")
+        Press("btnP2Decrease")
         Enter("txtMonOne", "2500")
-        For Each button In {"btnCalculate", "btnDouble", "btnHalve"}
-            Assert.Throws(Of InvalidCastException)(Sub() Press(button))
+        For Each button In {"btnDouble", "btnHalve"}
+            Press(button)
         Next
         Assert.Equal("8000", Shown("txtP1TotalLP"))
         Assert.Equal("8000", Shown("txtP2TotalLP"))
