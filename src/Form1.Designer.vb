@@ -25,7 +25,7 @@ Partial Class Form1
     Friend WithEvents btnDouble As System.Windows.Forms.Button
     Friend WithEvents lblP2LP As System.Windows.Forms.Label
     Friend WithEvents btnReset As System.Windows.Forms.Button
-    Friend WithEvents lplP1LP As System.Windows.Forms.Label
+    Friend WithEvents lblP1LP As System.Windows.Forms.Label
     Friend WithEvents txtP1TotalLP As System.Windows.Forms.TextBox
     Friend WithEvents lblLPDecrease As System.Windows.Forms.Label
     Friend WithEvents lblLPIncrease As System.Windows.Forms.Label
@@ -54,7 +54,7 @@ Partial Class Form1
         Me.lblMonsterTwo = New System.Windows.Forms.Label
         Me.lblLPIncrease = New System.Windows.Forms.Label
         Me.lblLPDecrease = New System.Windows.Forms.Label
-        Me.lplP1LP = New System.Windows.Forms.Label
+        Me.lblP1LP = New System.Windows.Forms.Label
         Me.lblP2LP = New System.Windows.Forms.Label
         Me.txtP2TotalLP = New System.Windows.Forms.TextBox
         Me.btnP2Decrease = New System.Windows.Forms.Button
@@ -153,15 +153,15 @@ Partial Class Form1
         Me.lblLPDecrease.TabIndex = 14
         Me.lblLPDecrease.Text = "LP Decrease:"
         '
-        'lplP1LP
+        'lblP1LP
         '
-        Me.lplP1LP.BackColor = System.Drawing.Color.Transparent
-        Me.lplP1LP.Font = New System.Drawing.Font("Microsoft Sans Serif", 12.0!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-        Me.lplP1LP.Location = New System.Drawing.Point(88, 352)
-        Me.lplP1LP.Name = "lplP1LP"
-        Me.lplP1LP.Size = New System.Drawing.Size(112, 23)
-        Me.lplP1LP.TabIndex = 15
-        Me.lplP1LP.Text = "Player 1 LP:"
+        Me.lblP1LP.BackColor = System.Drawing.Color.Transparent
+        Me.lblP1LP.Font = New System.Drawing.Font("Microsoft Sans Serif", 12.0!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.lblP1LP.Location = New System.Drawing.Point(88, 352)
+        Me.lblP1LP.Name = "lblP1LP"
+        Me.lblP1LP.Size = New System.Drawing.Size(112, 23)
+        Me.lblP1LP.TabIndex = 15
+        Me.lblP1LP.Text = "Player 1 LP:"
         '
         'lblP2LP
         '
@@ -299,7 +299,7 @@ Partial Class Form1
         Me.Controls.Add(Me.btnP1Decrease)
         Me.Controls.Add(Me.lblP2LP)
         Me.Controls.Add(Me.txtP2TotalLP)
-        Me.Controls.Add(Me.lplP1LP)
+        Me.Controls.Add(Me.lblP1LP)
         Me.Controls.Add(Me.lblLPDecrease)
         Me.Controls.Add(Me.lblLPIncrease)
         Me.Controls.Add(Me.lblMonsterTwo)
